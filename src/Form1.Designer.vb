@@ -541,6 +541,7 @@ Partial Class Form1
         Me.DataGridView1.RowTemplate.Height = 27
         Me.DataGridView1.Size = New System.Drawing.Size(10, 9)
         Me.DataGridView1.TabIndex = 89
+        Me.DataGridView1.Visible = False
         '
         'GroupBox2
         '

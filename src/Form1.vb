@@ -810,6 +810,9 @@ Public Class Form1
 
         Next
 
+        ' Mono's DataGridView throws when it rebinds while its columns size to all cells.
+        DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+        DataGridView2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DataGridView1.DataSource = dt
 
         '次に条件設定用のテーブルを作る
