@@ -223,7 +223,7 @@ Public Class Form1
 
             Case "Effective Current [A]_Number of layers", "Number of layers_Effective Current [A]"
                 Call Show_Pattern_Condition(1, 0, 0, 0, 0)
-                Call Show_Env_Condition(0, 1, 1, 0, 0, 0, 0)
+                Call Show_Env_Condition(0, 1, 0, 0, 0, 0, 0)
 
             Case "Effective Current [A]_Copper thickness [um]", "Copper thickness [um]_Effective Current [A]"
                 Call Show_Pattern_Condition(0, 1, 0, 0, 0)
@@ -312,6 +312,8 @@ Public Class Form1
                 Button_URL.Text = "Click here for detailed product information of " & ComboBox_CS_Name.Text
             Case "CQ33XX"
                 TextBox_CS_Resistance.Text = "1.6"
+                gsURL_product = "https://www.sensor-maker.example/global/en/products/current-sensor/lineup-current-sensor/cq33-series/"
+                Button_URL.Text = "Click here for detailed product information of " & ComboBox_CS_Name.Text
                 gdHoseival_Rsub = 1.512893982808023
                 gdcoeffR_CS = 30000
                 gdProduct_Area = 44.24
@@ -319,6 +321,8 @@ Public Class Form1
                 gdHoseival_CS_2 = -0.5322
             Case "CQ32XX"
                 TextBox_CS_Resistance.Text = "1.6"
+                gsURL_product = "https://www.sensor-maker.example/global/en/products/current-sensor/lineup-current-sensor/cq32-series/"
+                Button_URL.Text = "Click here for detailed product information of " & ComboBox_CS_Name.Text
                 gdHoseival_Rsub = 1.512893982808023
                 gdcoeffR_CS = 30000
                 gdProduct_Area = 44.24
@@ -396,6 +400,12 @@ Public Class Form1
                         gdProduct_Area = 83.93
                         gdHoseival_CS_1 = 3.25
                         gdHoseival_CS_2 = -0.124
+                    Case "CQ33XX", "CQ32XX"
+                        ' The name-change handler sets these too, but a shunt run may have
+                        ' overwritten them since.
+                        gdHoseival_Rsub = 1.512893982808023
+                        gdHoseival_CS_1 = 22.7
+                        gdHoseival_CS_2 = -0.5322
                 End Select
 
 
@@ -404,81 +414,6 @@ Public Class Form1
                 If TextBox_CS_Resistance.Text = "" Then
 
                     MessageBox.Show("Please select the name of current sensor IC product name.", "Error",
-                        MessageBoxButtons.OK, MessageBoxIcon.Error)
-
-                    Exit Sub
-
-                End If
-
-                ' A pattern field may be empty only when it is the X axis variable.
-                If ComboBox_Pattern_Layer.Text = "" And ComboBox_Axis_X.Text <> "Number of layers" Then
-
-                    MessageBox.Show("Please input the Number of layers.", "Error",
-                        MessageBoxButtons.OK, MessageBoxIcon.Error)
-
-                    Exit Sub
-
-                End If
-
-                If TextBox_Pattern_Thick.Text = "" And ComboBox_Axis_X.Text <> "Copper thickness [um]" Then
-
-                    MessageBox.Show("Please input the Copper thickness.", "Error",
-                        MessageBoxButtons.OK, MessageBoxIcon.Error)
-
-                    Exit Sub
-
-                End If
-
-
-                If TextBox_Pattern_Width.Text = "" And ComboBox_Axis_X.Text <> "Trace width [mm]" Then
-
-                    MessageBox.Show("Please input the Trace width.", "Error",
-                        MessageBoxButtons.OK, MessageBoxIcon.Error)
-
-                    Exit Sub
-
-                End If
-
-
-                If TextBox_Pattern_Length.Text = "" And ComboBox_Axis_X.Text <> "Trace Length [mm]" Then
-
-                    MessageBox.Show("Please input the Trace Length.", "Error",
-                        MessageBoxButtons.OK, MessageBoxIcon.Error)
-
-                    Exit Sub
-
-                End If
-
-                If ComboBox_Surface.Text = "" Then
-
-                    MessageBox.Show("Please select the Solder resist.", "Error",
-                        MessageBoxButtons.OK, MessageBoxIcon.Error)
-
-                    Exit Sub
-
-                End If
-
-                If TextBox_Ta.Text = "" Then
-
-                    MessageBox.Show("Please input the Ambient Temperature.", "Error",
-                        MessageBoxButtons.OK, MessageBoxIcon.Error)
-
-                    Exit Sub
-
-                End If
-
-                If TextBox_Irms.Text = "" And ComboBox_Axis_X.Text <> "Effective Current [A]" Then
-
-                    MessageBox.Show("Please input the Effective Current [A].", "Error",
-                        MessageBoxButtons.OK, MessageBoxIcon.Error)
-
-                    Exit Sub
-
-                End If
-
-                If ComboBox_Direction.Text = "" Then
-
-                    MessageBox.Show("Please select the Board placement direction.", "Error",
                         MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                     Exit Sub
@@ -500,6 +435,11 @@ Public Class Form1
                 End If
                 If TextBox_Shunt_SizeX.Text = "" Or TextBox_Shunt_SizeY.Text = "" Or TextBox_Shunt_SizeZ.Text = "" Then
                     MessageBox.Show("Please enter the size of the shunt/cement resistor.", "Error",
+                        MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End If
+                If ComboBox_Shunt_Name.Text = "" Then
+                    MessageBox.Show("Please select the Resistor Types.", "Error",
                         MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
@@ -539,6 +479,109 @@ Public Class Form1
 
         End Select
 
+        ' A pattern field may be empty only when it is an axis variable.
+        If ComboBox_Pattern_Layer.Text = "" And ComboBox_Axis_X.Text <> "Number of layers" And ComboBox_Axis_Y.Text <> "Number of layers" Then
+
+            MessageBox.Show("Please input the Number of layers.", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Exit Sub
+
+        End If
+
+        If TextBox_Pattern_Thick.Text = "" And ComboBox_Axis_X.Text <> "Copper thickness [um]" And ComboBox_Axis_Y.Text <> "Copper thickness [um]" Then
+
+            MessageBox.Show("Please input the Copper thickness.", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Exit Sub
+
+        End If
+
+
+        If TextBox_Pattern_Width.Text = "" And ComboBox_Axis_X.Text <> "Trace width [mm]" And ComboBox_Axis_Y.Text <> "Trace width [mm]" Then
+
+            MessageBox.Show("Please input the Trace width.", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Exit Sub
+
+        End If
+
+
+        If TextBox_Pattern_Length.Text = "" And ComboBox_Axis_X.Text <> "Trace Length [mm]" And ComboBox_Axis_Y.Text <> "Trace Length [mm]" Then
+
+            MessageBox.Show("Please input the Trace Length.", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Exit Sub
+
+        End If
+
+        If ComboBox_Surface.Text = "" Then
+
+            MessageBox.Show("Please select the Solder resist.", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Exit Sub
+
+        End If
+
+        If TextBox_Ta.Text = "" Then
+
+            MessageBox.Show("Please input the Ambient Temperature.", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Exit Sub
+
+        End If
+
+        If TextBox_Irms.Text = "" And ComboBox_Axis_X.Text <> "Effective Current [A]" And ComboBox_Axis_Y.Text <> "Effective Current [A]" Then
+
+            MessageBox.Show("Please input the Effective Current [A].", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Exit Sub
+
+        End If
+
+        If ComboBox_Direction.Text = "" Then
+
+            MessageBox.Show("Please select the Board placement direction.", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Exit Sub
+
+        End If
+
+        If TextBox_HeatTemp.Text = "" And TextBox_HeatTemp.BackColor = rORIGINAL_COLOR Then
+
+            MessageBox.Show("Please input the ΔT torelance.", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Exit Sub
+
+        End If
+
+        If TextBox_SubLength.Text = "" Then
+
+            MessageBox.Show("Please input the Typical PCB Length.", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Exit Sub
+
+        End If
+
+        ' Without an X axis there is no range and no column to calculate.
+        If ComboBox_Axis_X.Text = "" Then
+
+            MessageBox.Show("Please select the Horizontal axis.", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Exit Sub
+
+        End If
+
         ' 銅層数
         If ComboBox_Pattern_Layer.BackColor = rORIGINAL_COLOR Then
             rNum_layer = CType(ComboBox_Pattern_Layer.Text, Double)
@@ -554,7 +597,7 @@ Public Class Form1
         End If
 
         ' If the box is enabled but empty, rL_m stays 0. Validation allows an empty box only when
-        ' it is the X axis, and the axis loop then sets the value.
+        ' it is an axis variable: the X axis loop then sets the value, and a Y axis box is grey.
         If TextBox_Pattern_Length.BackColor = rORIGINAL_COLOR Then
             If TextBox_Pattern_Length.Text <> "" Then
                 rL_m = CType(TextBox_Pattern_Length.Text, Double)
@@ -753,7 +796,7 @@ Public Class Form1
                             rW_m = rW_m + i_Value_hand
                             gd_Y1value(iAxis_count, giLegend_Num) = rW_m
                         Case ("Effective Current [A]")
-                            rIrms = rIrms + i_Value_hand
+                            rIrms = rIrms - i_Value_hand
                             gd_Y1value(iAxis_count, giLegend_Num) = rIrms
                     End Select
 
@@ -779,16 +822,16 @@ Public Class Form1
                             rW_m = rW_m - i_Value_hand
                             gd_Y1value(iAxis_count, giLegend_Num) = rW_m
                         Case ("Effective Current [A]")
-                            rIrms = rIrms - i_Value_hand
+                            rIrms = rIrms + i_Value_hand
                             gd_Y1value(iAxis_count, giLegend_Num) = rIrms
                     End Select
                 End If
 
-                ' On the last pass ΔT is divided by the product correction mW = CS_1 · Irms^CS_2
-                ' and stored as the result. rW_th is changed in place, so the next X point starts
-                ' its search from the corrected value. Example for CZ37XX at 50 A: 3.25 ·
-                ' 50^-0.124 ≈ 2.00, so 40 ℃ becomes about 20 ℃.
-                If rCode = 1000 Then
+                ' When ΔT is the Y axis, on the last pass it is divided by the product correction
+                ' mW = CS_1 · Irms^CS_2 and stored as the result. rW_th is changed in place, so the
+                ' next X point starts its search from the corrected value. Example for CZ37XX at
+                ' 50 A: 3.25 · 50^-0.124 ≈ 2.00, so 40 ℃ becomes about 20 ℃.
+                If rCode = 1000 And gsCondition_Y = "Temperature rise (ΔT) [℃]" Then
                     mW = gdHoseival_CS_1 * (rIrms ^ gdHoseival_CS_2)
                     rW_th = rW_th / mW
                     gd_Y1value(iAxis_count, giLegend_Num) = rW_th
@@ -960,7 +1003,7 @@ Public Class Form1
     ''' <summary>
     ''' Writes the timestamp, the legend header, the condition grid, an axis line, then a header and
     ''' the result grid. Both grids pass through the clipboard, which replaces what the user had
-    ''' copied. At least one calculation must have run so both grids have cells to copy.
+    ''' copied. Before any calculation the grids have no cells to copy, and an error is shown.
     ''' </summary>
     Sub SaveCSV()
         Dim dnow As DateTime = DateTime.Now
@@ -969,6 +1012,11 @@ Public Class Form1
         DataGridView2.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithAutoHeaderText
         'DataGridViewの場所を選択 
         DataGridView2.SelectAll()
+        If DataGridView2.GetClipboardContent() Is Nothing Then
+            MessageBox.Show("Please calculate before saving.", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ' クリップボードにコピー 
         Clipboard.SetDataObject(DataGridView2.GetClipboardContent().GetText(TextDataFormat.CommaSeparatedValue))
 
@@ -1070,7 +1118,8 @@ Public Class Form1
 
     ''' <summary>
     ''' hc = 3.86·√(v/L) for forced air. 1 m/s over 0.3 m gives ≈7.05 W/m²K. The result goes into
-    ''' TextBox_Qc and so overrides natural convection in the calculation.
+    ''' TextBox_Qc and so overrides natural convection in the calculation. Clearing the wind speed
+    ''' clears it.
     ''' </summary>
     Private Sub TextBox_WindVerocityChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_WindVerocity.TextChanged
         Dim sub_length As String
@@ -1089,7 +1138,10 @@ Public Class Form1
 
         End If
 
-        If TextBox_WindVerocity.Text = "" Then Exit Sub
+        If TextBox_WindVerocity.Text = "" Then
+            TextBox_Qc.Text = ""
+            Exit Sub
+        End If
 
         TextBox_Qc.Text = 3.86 * ((CType(TextBox_WindVerocity.Text, Double) / CType(sub_length, Double)) ^ (0.5))
     End Sub
@@ -1102,6 +1154,7 @@ Public Class Form1
         Chart1.Series.Clear()
 
         giLegend_Num = 1
+        TextBox_Legend.Text = "Name1"
     End Sub
 
     Private Sub Button_URL_Click(sender As Object, e As EventArgs) Handles Button_URL.Click

@@ -25,8 +25,11 @@ Public Class Form1Tests
                                If answer Is Nothing Then Find(Of Button)(d, "OK").PerformClick() Else answer(d)
                            End Sub
         t.Start()
-        act()
-        t.Dispose()
+        Try
+            act()
+        Finally
+            t.Dispose()
+        End Try
         Return caption
     End Function
 
@@ -70,6 +73,36 @@ Public Class Form1Tests
         form.TextBox_Irms.Text = "30"
         form.Button_Exe_CS.PerformClick()
         Assert.Equal({"2", "4", "6", "8"}, Results().Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+
+        form.ComboBox_Axis_Y.Text = "Effective Current [A]"
+        Assert.True(form.TextBox_HeatTemp.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub CurrentAsYIsSearchedForTheGivenDeltaT()
+        form.ComboBox_CS_Name.Text = "CZ37XX"
+        form.ComboBox_Axis_Y.Text = "Effective Current [A]"
+        form.ComboBox_Axis_X.Text = "Trace width [mm]"
+        form.Button_Exe_CS.PerformClick()
+        form.TextBox_HeatTemp.Text = "40"
+        form.Button_Exe_CS.PerformClick()
+        Dim at20 = Results().Rows.Cast(Of DataRow)().Select(Function(r) CDbl(r(1))).ToList()
+        Dim at40 = Results().Rows.Cast(Of DataRow)().Select(Function(r) CDbl(r(2))).ToList()
+        Assert.InRange(at20(0), 5, 50)
+        Assert.True(at20.Zip(at20.Skip(1), Function(a, b) b > a).All(Function(up) up), String.Join(" ", at20))
+        Assert.True(at20.Zip(at40, Function(a, b) b > a).All(Function(up) up))
+    End Sub
+
+    <Fact>
+    Public Sub DeltaTAsXCalculatesTheAxisVariablesItClears()
+        form.ComboBox_CS_Name.Text = "CZ37XX"
+        form.ComboBox_Axis_X.Text = "Temperature rise (ΔT) [℃]"
+        form.ComboBox_Axis_Y.Text = "Effective Current [A]"
+        Assert.Null(Dialog(AddressOf form.Button_Exe_CS.PerformClick))
+        form.TextBox_Irms.Text = "30"
+        form.ComboBox_Axis_Y.Text = "Number of layers"
+        Assert.Null(Dialog(AddressOf form.Button_Exe_CS.PerformClick))
+        Assert.Equal(19, Results().Rows.Count)
     End Sub
 
     <Fact>
@@ -90,7 +123,7 @@ Public Class Form1Tests
         Assert.Empty(form.Chart1.Series)
         form.TextBox_Irms.Text = "30"
         form.Button_Exe_CS.PerformClick()
-        Assert.Equal({"Trace Length [mm]", "Name3_CZ37XX"}, Results().Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName))
+        Assert.Equal({"Trace Length [mm]", "Name1_CZ37XX"}, Results().Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName))
         Assert.Single(form.Chart1.Series)
     End Sub
 
@@ -172,12 +205,25 @@ Public Class Form1Tests
 
         form.TextBox_Ta.Text = ""
         Assert.Equal("Error", Dialog(AddressOf form.Button_Exe_CS.PerformClick))
+        form.TextBox_Ta.Text = "25"
+        form.TextBox_SubLength.Text = ""
+        Assert.Equal("Error", Dialog(AddressOf form.Button_Exe_CS.PerformClick))
+    End Sub
+
+    <Fact>
+    Public Sub EnabledDeltaTLeftEmptyAndNoXAxisAreRefused()
+        form.ComboBox_CS_Name.Text = "CZ37XX"
+        Assert.Equal("Error", Dialog(AddressOf form.Button_Exe_CS.PerformClick))
+        OverCurrent()
+        form.ComboBox_Axis_Y.Text = "Effective Current [A]"
+        form.ComboBox_Axis_X.Text = "Copper thickness [um]"
+        Assert.Equal("Error", Dialog(AddressOf form.Button_Exe_CS.PerformClick))
+        Assert.Null(form.DataGridView1.DataSource)
     End Sub
 
     <Fact>
     Public Sub CalculateShuntResistorChecksResistanceAndSize()
         OverCurrent()
-        form.ComboBox_Shunt_Name.Text = "Shunt Resistor(Normal type)"
         Assert.Equal("Error", Dialog(AddressOf form.Button_Exe_Shunt.PerformClick))
         form.TextBox_Shunt_Resistance.Text = "0.5"
         form.TextBox_Shunt_SizeX.Text = "6.4"
@@ -186,6 +232,10 @@ Public Class Form1Tests
         Assert.Null(form.DataGridView1.DataSource)
 
         form.TextBox_Shunt_SizeZ.Text = "1"
+        Assert.Equal("Error", Dialog(AddressOf form.Button_Exe_Shunt.PerformClick))
+        form.ComboBox_Shunt_Name.Text = "Shunt Resistor(Normal type)"
+        form.TextBox_Ta.Text = ""
+        Assert.Equal("Error", Dialog(AddressOf form.Button_Exe_Shunt.PerformClick))
         form.TextBox_Ta.Text = "85"
         form.Button_Exe_Shunt.PerformClick()
         form.TextBox_TSR.Text = "0"
@@ -203,6 +253,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ShuntRunLeavesTheSensorResultAsItWas()
+        OverCurrent("CQ33XX")
+        form.Button_Exe_CS.PerformClick()
+        form.ComboBox_Shunt_Name.Text = "Cement Resistor"
+        form.TextBox_Shunt_Resistance.Text = "0.5"
+        form.TextBox_Shunt_SizeX.Text = "6.4"
+        form.TextBox_Shunt_SizeY.Text = "3.2"
+        form.TextBox_Shunt_SizeZ.Text = "1"
+        form.Button_Exe_Shunt.PerformClick()
+        form.Button_Exe_CS.PerformClick()
+        For Each row As DataRow In Results().Rows
+            Assert.Equal(row(1), row(3))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub WindSpeedFillsHcFromTheTypicalPcbLength()
         form.TextBox_WindVerocity.Text = "1"
         Assert.Equal(7.047, CDbl(form.TextBox_Qc.Text), 3)
@@ -214,6 +280,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SaveWritesShiftJisCsv()
+        Assert.Equal("Error", Dialog(AddressOf form.Button_Save_CSV.PerformClick))
         OverCurrent()
         form.Button_Exe_CS.PerformClick()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "save-test.csv")
