@@ -39,50 +39,45 @@ Public Class Form1
     Public Sub Show_Pattern_Condition(c1 As Integer, c2 As Integer, c3 As Integer, c4 As Integer, c5 As Integer)
 
         Dim rORIGINAL_COLOR As Color
-        Dim rACTUAL_COLOR As Color
-        Dim rCODE_REFLAGE As Integer
+        Dim rDISABLED_COLOR As Color
         rORIGINAL_COLOR = Color.LemonChiffon
-        rACTUAL_COLOR = Color.Gray
+        rDISABLED_COLOR = Color.Gray
 
         'パラ=圧電材料・形状
-        rCODE_REFLAGE = c1
-        Select Case rCODE_REFLAGE
+        Select Case c1
             Case 0
                 ComboBox_Pattern_Layer.Enabled = True
                 ComboBox_Pattern_Layer.BackColor = rORIGINAL_COLOR
             Case 1
                 ComboBox_Pattern_Layer.Enabled = False
-                ComboBox_Pattern_Layer.BackColor = rACTUAL_COLOR
+                ComboBox_Pattern_Layer.BackColor = rDISABLED_COLOR
         End Select
 
-        rCODE_REFLAGE = c2
-        Select Case rCODE_REFLAGE
+        Select Case c2
             Case 0
                 TextBox_Pattern_Thick.Enabled = True
                 TextBox_Pattern_Thick.BackColor = rORIGINAL_COLOR
             Case 1
                 TextBox_Pattern_Thick.Enabled = False
-                TextBox_Pattern_Thick.BackColor = rACTUAL_COLOR
+                TextBox_Pattern_Thick.BackColor = rDISABLED_COLOR
         End Select
 
-        rCODE_REFLAGE = c4
-        Select Case rCODE_REFLAGE
+        Select Case c4
             Case 0
                 TextBox_Pattern_Width.Enabled = True
                 TextBox_Pattern_Width.BackColor = rORIGINAL_COLOR
             Case 1
                 TextBox_Pattern_Width.Enabled = False
-                TextBox_Pattern_Width.BackColor = rACTUAL_COLOR
+                TextBox_Pattern_Width.BackColor = rDISABLED_COLOR
         End Select
 
-        rCODE_REFLAGE = c5
-        Select Case rCODE_REFLAGE
+        Select Case c5
             Case 0
                 TextBox_Pattern_Length.Enabled = True
                 TextBox_Pattern_Length.BackColor = rORIGINAL_COLOR
             Case 1
                 TextBox_Pattern_Length.Enabled = False
-                TextBox_Pattern_Length.BackColor = rACTUAL_COLOR
+                TextBox_Pattern_Length.BackColor = rDISABLED_COLOR
         End Select
     End Sub
     ''' <summary>
@@ -91,80 +86,72 @@ Public Class Form1
     Public Sub Show_Env_Condition(c1 As Integer, c2 As Integer, c3 As Integer, c4 As Integer, c5 As Integer, c6 As Integer, c7 As Integer)
 
         Dim rORIGINAL_COLOR As Color
-        Dim rACTUAL_COLOR As Color
-        Dim rCODE_REFLAGE As Integer
+        Dim rDISABLED_COLOR As Color
         rORIGINAL_COLOR = Color.LemonChiffon
-        rACTUAL_COLOR = Color.Gray
+        rDISABLED_COLOR = Color.Gray
 
         '条件=環境
-        rCODE_REFLAGE = c1
-        Select Case rCODE_REFLAGE
+        Select Case c1
             Case 0
                 TextBox_Ta.Enabled = True
                 TextBox_Ta.BackColor = rORIGINAL_COLOR
             Case 1
                 TextBox_Ta.Enabled = False
-                TextBox_Ta.BackColor = rACTUAL_COLOR
+                TextBox_Ta.BackColor = rDISABLED_COLOR
         End Select
 
-        rCODE_REFLAGE = c2
-        Select Case rCODE_REFLAGE
+        Select Case c2
             Case 0
                 TextBox_Irms.Enabled = True
                 TextBox_Irms.BackColor = rORIGINAL_COLOR
             Case 1
                 TextBox_Irms.Enabled = False
-                TextBox_Irms.BackColor = rACTUAL_COLOR
+                TextBox_Irms.BackColor = rDISABLED_COLOR
         End Select
 
-        rCODE_REFLAGE = c3
-        Select Case rCODE_REFLAGE
+        Select Case c3
             Case 0
                 TextBox_HeatTemp.Enabled = True
                 TextBox_HeatTemp.BackColor = rORIGINAL_COLOR
             Case 1
                 TextBox_HeatTemp.Enabled = False
-                TextBox_HeatTemp.BackColor = rACTUAL_COLOR
+                TextBox_HeatTemp.BackColor = rDISABLED_COLOR
         End Select
 
-        rCODE_REFLAGE = c4
-        Select Case rCODE_REFLAGE
+        Select Case c4
             Case 0
                 ComboBox_Surface.Enabled = True
                 ComboBox_Surface.BackColor = rORIGINAL_COLOR
             Case 1
                 ComboBox_Surface.Enabled = False
-                ComboBox_Surface.BackColor = rACTUAL_COLOR
+                ComboBox_Surface.BackColor = rDISABLED_COLOR
         End Select
 
-        rCODE_REFLAGE = c5
-        Select Case rCODE_REFLAGE
+        Select Case c5
             Case 0
                 ComboBox_Direction.Enabled = True
                 ComboBox_Direction.BackColor = rORIGINAL_COLOR
             Case 1
                 ComboBox_Direction.Enabled = False
-                ComboBox_Direction.BackColor = rACTUAL_COLOR
+                ComboBox_Direction.BackColor = rDISABLED_COLOR
         End Select
 
-        rCODE_REFLAGE = c6
-        Select Case rCODE_REFLAGE
+        Select Case c6
             Case 0
                 TextBox_Qr.Enabled = True
                 TextBox_Qr.BackColor = rORIGINAL_COLOR
             Case 1
                 TextBox_Qr.Enabled = False
-                TextBox_Qr.BackColor = rACTUAL_COLOR
+                TextBox_Qr.BackColor = rDISABLED_COLOR
         End Select
 
-        rCODE_REFLAGE = c7
-        Select Case rCODE_REFLAGE
+        Select Case c7
             Case 0
                 TextBox_Qc.Enabled = True
                 TextBox_Qc.BackColor = rORIGINAL_COLOR
             Case 1
                 TextBox_Qc.Enabled = False
-                TextBox_Qc.BackColor = rACTUAL_COLOR
+                TextBox_Qc.BackColor = rDISABLED_COLOR
         End Select
 
     End Sub
@@ -364,7 +351,6 @@ Public Class Form1
 
         Dim rCS_Name As String = ""
         Dim rORIGINAL_COLOR As Color = Color.LemonChiffon
-        Dim rACTUAL_COLOR As Color = Color.Gray
 
         ' Each run builds fresh tables. Previous series survive only through gd_Y1value and
         ' gsConditon.
