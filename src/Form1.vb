@@ -342,10 +342,10 @@ Public Class Form1
         End If
 
 
-        Dim rrho_Cu, t_Cu, mW, rsig, rW_th, rthR As Double
-        Dim rFact, rNum_layer, rW_m, risbu, rbunsi As Double
-        Dim iAxis_count, rCode As Integer
-        Dim rL_m, rAta, rIrms, rRthjc, rhc_L, rdHc_L, qr, qc, A_area, A_sub, Ar As Double
+        Dim rrho_Cu, t_Cu, rCorrection, rR_part_Ta, rDelta_T, rA_sub_m2 As Double
+        Dim rEmissivity, rNum_layer, rW_m, rLoss_r, rLoss_c As Double
+        Dim iAxis_count, iPass As Integer
+        Dim rL_m, rAta, rIrms, rR_trace, rhc_L, rA_loss, qr, qc, A_area, A_sub, rCoeffR As Double
         Dim rboltz As Double
         Dim rTo As Double
 
@@ -364,7 +364,7 @@ Public Class Form1
         rboltz = 0.00000005670D
         rTo = 273.15D
 
-        Dim r_A_Sr_Effectiv As Double
+        Dim rR_part As Double
 
         Select Case SenderButton.Name
             Case Button_Exe_CS.Name
@@ -407,9 +407,9 @@ Public Class Form1
                 End If
 
                 rCS_Name = ComboBox_CS_Name.Text
-                r_A_Sr_Effectiv = CType(TextBox_CS_Resistance.Text, Double)
+                rR_part = CType(TextBox_CS_Resistance.Text, Double)
                 A_area = gdProduct_Area
-                Ar = gdcoeffR_CS
+                rCoeffR = gdcoeffR_CS
 
             Case Button_Exe_Shunt.Name
                 'Shunt 
@@ -448,7 +448,7 @@ Public Class Form1
                         gdHoseival_CS_1 = 1.63
                         gdHoseival_CS_2 = -0.14
                 End Select
-                r_A_Sr_Effectiv = CType(TextBox_Shunt_Resistance.Text, Double)
+                rR_part = CType(TextBox_Shunt_Resistance.Text, Double)
                 ' Resistor surface area in mm² counts one L·W face plus both side pairs. Example
                 ' 6.4 × 3.2 × 1: 20.48 + 6.4 + 12.8 = 39.68 mm².
                 A_area = CType(TextBox_Shunt_SizeX.Text, Double) * CType(TextBox_Shunt_SizeY.Text, Double) _
@@ -457,9 +457,9 @@ Public Class Form1
 
                 ' An empty coefficient means no change in resistance with temperature.
                 If TextBox_TSR.Text = "" Then
-                    Ar = 0
+                    rCoeffR = 0
                 Else
-                    Ar = CType(TextBox_TSR.Text, Double)
+                    rCoeffR = CType(TextBox_TSR.Text, Double)
                 End If
 
 
@@ -611,24 +611,24 @@ Public Class Form1
 
         If TextBox_HeatTemp.BackColor = rORIGINAL_COLOR Then
 
-            ' The entered ΔT is divided by the same mW before it seeds the search. This needs
-            ' rIrms, so it must stay after the Irms read.
-            rW_th = CType(TextBox_HeatTemp.Text, Double)
-            mW = gdHoseival_CS_1 * (rIrms ^ gdHoseival_CS_2)
+            ' The entered ΔT is divided by the same rCorrection before it seeds the search. This
+            ' needs rIrms, so it must stay after the Irms read.
+            rDelta_T = CType(TextBox_HeatTemp.Text, Double)
+            rCorrection = gdHoseival_CS_1 * (rIrms ^ gdHoseival_CS_2)
 
-            rW_th = rW_th / mW
+            rDelta_T = rDelta_T / rCorrection
         Else
-            rW_th = 20
+            rDelta_T = 20
         End If
 
         ' Only "Apply" or "None" set the emissivity. Any other text leaves 0, which removes
         ' radiation loss.
         If ComboBox_Surface.Text = "Apply" Then
-            rFact = 0.85
+            rEmissivity = 0.85
         End If
 
         If ComboBox_Surface.Text = "None" Then
-            rFact = 0.60
+            rEmissivity = 0.60
         End If
 
 
@@ -659,8 +659,7 @@ Public Class Form1
         Next
 
         '相対誤差の計算
-        Dim i_Value_hand As Double = 0
-        i_Value_hand = 0.1
+        Dim rStep As Double = 0.1
 
         System.Console.WriteLine("---------------------CALUCULATION-START-----------------------")
 
@@ -670,7 +669,7 @@ Public Class Form1
 
             Select Case gsCondition_X
                 Case ("Temperature rise (ΔT) [℃]")
-                    rW_th = iAxis_count
+                    rDelta_T = iAxis_count
                 Case ("Number of layers")
                     rNum_layer = iAxis_count
                 Case ("Copper thickness [um]")
@@ -691,19 +690,19 @@ Public Class Form1
 
             ' Each X point runs a fixed 1000-pass search on the Y variable. There is no early
             ' exit, so the result is whatever value the last pass reaches.
-            For rCode = 1 To 1000
+            For iPass = 1 To 1000
 
                 '等価抵抗Rを求める : R=ρ_Cu *L /(A) → R=ρ_Cu *L /(N_L*T_Cu *W_total)
-                rRthjc = 2 * rrho_Cu * rL_m / (t_Cu * rNum_layer * rW_m) * 1000000000
+                rR_trace = 2 * rrho_Cu * rL_m / (t_Cu * rNum_layer * rW_m) * 1000000000
                 'チャンネル単位の抵抗
-                rsig = r_A_Sr_Effectiv * (1 + Ar * 0.000001 * (rAta - 25))
-                ' rRthjc is the trace resistance in mΩ. ρ is in Ω·m, L and W in mm and t in um,
+                rR_part_Ta = rR_part * (1 + rCoeffR * 0.000001 * (rAta - 25))
+                ' rR_trace is the trace resistance in mΩ. ρ is in Ω·m, L and W in mm and t in um,
                 ' which is why the factor is 1e9. The defaults give 2·1.68e-8·40/(70·4·20)·1e9 =
-                ' 0.24 mΩ, and ×1.186 for CZ37XX gives ≈0.285 mΩ. rsig is the part resistance at
-                ' Ta, shifted by the ppm/℃ coefficient from 25 ℃: 0.27 mΩ at 33600 ppm and 85 ℃
-                ' gives 0.27·3.016 ≈ 0.81 mΩ. Both are recomputed every pass because the Y
-                ' variable may be L, W, t or the layer count.
-                rRthjc = rRthjc * gdHoseival_Rsub
+                ' 0.24 mΩ, and ×1.186 for CZ37XX gives ≈0.285 mΩ. rR_part_Ta is the part resistance
+                ' at Ta, shifted by the ppm/℃ coefficient from 25 ℃: 0.27 mΩ at 33600 ppm and 85 ℃
+                ' gives 0.27·3.016 ≈ 0.81 mΩ. Both are recomputed every pass because the Y variable
+                ' may be L, W, t or the layer count.
+                rR_trace = rR_trace * gdHoseival_Rsub
 
                 ' On the board-area axis A_sub comes from the axis or the search. Otherwise it is
                 ' both faces of the L×W trace, in mm².
@@ -713,29 +712,29 @@ Public Class Form1
 
                 Dim rA_all As Double = (A_sub + A_area) * 0.000001
 
-                rthR = A_sub * 0.000001
+                rA_sub_m2 = A_sub * 0.000001
 
 
-                ' A_sub enters both rA_all and rthR, so the loss area is 2·A_sub + A_area in m².
-                ' Defaults: (1600 + 83.93 + 1600)·1e-6 ≈ 3.28e-3 m².
-                rdHc_L = rA_all + rthR
+                ' A_sub enters both rA_all and rA_sub_m2, so the loss area is 2·A_sub + A_area in
+                ' m². Defaults: (1600 + 83.93 + 1600)·1e-6 ≈ 3.28e-3 m².
+                rA_loss = rA_all + rA_sub_m2
 
 
                 '--------------------------------------------------------------------
                 'パラメータ計算
-                Dim rPij = rIrms * rIrms * (rsig + rRthjc) * 0.001 'チャンネル当たりの発生熱                
+                Dim rHeat = rIrms * rIrms * (rR_part_Ta + rR_trace) * 0.001 'チャンネル当たりの発生熱                
                 '--------------------------------------------------------------------------
 
                 '誤差計算
 
-                qr = rFact * rboltz * ((rAta + rW_th + rTo) ^ 2 + (rAta + rTo) ^ 2) * ((rAta + rW_th + rTo) + (rAta + rTo))
+                qr = rEmissivity * rboltz * ((rAta + rDelta_T + rTo) ^ 2 + (rAta + rTo) ^ 2) * ((rAta + rDelta_T + rTo) + (rAta + rTo))
 
 
                 ' qr is ε·σ·(T1²+T2²)(T1+T2) with temperatures in kelvin. Ta 25, ΔT 20 and ε 0.85
                 ' give ≈5.65 W/m²K. qc is 2.51·C·(ΔT/L)^0.25, with L the board length in m taken
                 ' from TextBox_SubLength. Horizontal, 20 ℃ and 0.3 m give 2.51·0.405·2.857 ≈ 2.90.
                 ' gdPara_hc_L holds text and is converted here, so that box must hold a number.
-                qc = 2.51 * rhc_L * ((rW_th / gdPara_hc_L) ^ (0.25))
+                qc = 2.51 * rhc_L * ((rDelta_T / gdPara_hc_L) ^ (0.25))
 
                 ' A typed hr or hc replaces the computed value on every pass, so it stays constant
                 ' during the search.
@@ -743,46 +742,46 @@ Public Class Form1
 
                 If TextBox_Qc.Text <> "" Then qc = CType(TextBox_Qc.Text, Double)
 
-                ' Losses are h·ΔT·area, in W. rPij is I²·R with R in mΩ, hence the 0.001: 50 A
+                ' Losses are h·ΔT·area, in W. rHeat is I²·R with R in mΩ, hence the 0.001: 50 A
                 ' through 0.555 mΩ gives 1.39 W. Against about 0.37 + 0.19 = 0.56 W of loss, ΔT is
                 ' raised.
-                risbu = qr * rW_th * rdHc_L
-                rbunsi = qc * rW_th * rdHc_L
+                rLoss_r = qr * rDelta_T * rA_loss
+                rLoss_c = qc * rDelta_T * rA_loss
                 ' The residual is heat generated minus radiative and convective loss, in W. The
                 ' step halves when the residual is already smaller than it and doubles otherwise.
-                ' i_Value_hand is set once before the X loop, so the step size carries over from
+                ' rStep is set once before the X loop, so the step size carries over from
                 ' one X point to the next.
-                If Math.Abs((rPij - risbu) - rbunsi) < i_Value_hand Then
-                    i_Value_hand = i_Value_hand / 2
+                If Math.Abs((rHeat - rLoss_r) - rLoss_c) < rStep Then
+                    rStep = rStep / 2
                 Else
-                    i_Value_hand = i_Value_hand * 2
+                    rStep = rStep * 2
                 End If
 
                 'パラメータ更新
-                If rPij > risbu + rbunsi Then
+                If rHeat > rLoss_r + rLoss_c Then
 
                     '計算式のパラメータを更新する
                     Select Case gsCondition_Y
                         Case ("Temperature rise (ΔT) [℃]")
-                            rW_th = rW_th + i_Value_hand
-                            gd_Y1value(iAxis_count, giLegend_Num) = rW_th
+                            rDelta_T = rDelta_T + rStep
+                            gd_Y1value(iAxis_count, giLegend_Num) = rDelta_T
                         Case ("Number of layers")
-                            rNum_layer = rNum_layer + i_Value_hand
+                            rNum_layer = rNum_layer + rStep
                             gd_Y1value(iAxis_count, giLegend_Num) = rNum_layer
                         Case ("Copper thickness [um]")
-                            t_Cu = t_Cu + i_Value_hand
+                            t_Cu = t_Cu + rStep
                             gd_Y1value(iAxis_count, giLegend_Num) = t_Cu
                         Case ("基板条件(放熱面積)")
-                            A_sub = A_sub + i_Value_hand
+                            A_sub = A_sub + rStep
                             gd_Y1value(iAxis_count, giLegend_Num) = A_sub
                         Case ("Trace Length [mm]")
-                            rL_m = rL_m + i_Value_hand
+                            rL_m = rL_m + rStep
                             gd_Y1value(iAxis_count, giLegend_Num) = rL_m
                         Case ("Trace width [mm]")
-                            rW_m = rW_m + i_Value_hand
+                            rW_m = rW_m + rStep
                             gd_Y1value(iAxis_count, giLegend_Num) = rW_m
                         Case ("Effective Current [A]")
-                            rIrms = rIrms - i_Value_hand
+                            rIrms = rIrms - rStep
                             gd_Y1value(iAxis_count, giLegend_Num) = rIrms
                     End Select
 
@@ -790,37 +789,37 @@ Public Class Form1
 
                     Select Case gsCondition_Y
                         Case ("Temperature rise (ΔT) [℃]")
-                            rW_th = rW_th - i_Value_hand
-                            gd_Y1value(iAxis_count, giLegend_Num) = rW_th
+                            rDelta_T = rDelta_T - rStep
+                            gd_Y1value(iAxis_count, giLegend_Num) = rDelta_T
                         Case ("Number of layers")
-                            rNum_layer = rNum_layer - i_Value_hand
+                            rNum_layer = rNum_layer - rStep
                             gd_Y1value(iAxis_count, giLegend_Num) = rNum_layer
                         Case ("Copper thickness [um]")
-                            t_Cu = t_Cu - i_Value_hand
+                            t_Cu = t_Cu - rStep
                             gd_Y1value(iAxis_count, giLegend_Num) = t_Cu
                         Case ("基板条件(放熱面積)")
-                            A_sub = A_sub - i_Value_hand
+                            A_sub = A_sub - rStep
                             gd_Y1value(iAxis_count, giLegend_Num) = A_sub
                         Case ("Trace Length [mm]")
-                            rL_m = rL_m - i_Value_hand
+                            rL_m = rL_m - rStep
                             gd_Y1value(iAxis_count, giLegend_Num) = rL_m
                         Case ("Trace width [mm]")
-                            rW_m = rW_m - i_Value_hand
+                            rW_m = rW_m - rStep
                             gd_Y1value(iAxis_count, giLegend_Num) = rW_m
                         Case ("Effective Current [A]")
-                            rIrms = rIrms + i_Value_hand
+                            rIrms = rIrms + rStep
                             gd_Y1value(iAxis_count, giLegend_Num) = rIrms
                     End Select
                 End If
 
                 ' When ΔT is the Y axis, on the last pass it is divided by the product correction
-                ' mW = CS_1 · Irms^CS_2 and stored as the result. rW_th is changed in place, so the
-                ' next X point starts its search from the corrected value. Example for CZ37XX at
-                ' 50 A: 3.25 · 50^-0.124 ≈ 2.00, so 40 ℃ becomes about 20 ℃.
-                If rCode = 1000 And gsCondition_Y = "Temperature rise (ΔT) [℃]" Then
-                    mW = gdHoseival_CS_1 * (rIrms ^ gdHoseival_CS_2)
-                    rW_th = rW_th / mW
-                    gd_Y1value(iAxis_count, giLegend_Num) = rW_th
+                ' rCorrection = CS_1 · Irms^CS_2 and stored as the result. rDelta_T is changed in
+                ' place, so the next X point starts its search from the corrected value. Example for
+                ' CZ37XX at 50 A: 3.25 · 50^-0.124 ≈ 2.00, so 40 ℃ becomes about 20 ℃.
+                If iPass = 1000 And gsCondition_Y = "Temperature rise (ΔT) [℃]" Then
+                    rCorrection = gdHoseival_CS_1 * (rIrms ^ gdHoseival_CS_2)
+                    rDelta_T = rDelta_T / rCorrection
+                    gd_Y1value(iAxis_count, giLegend_Num) = rDelta_T
                 End If
 
             Next
@@ -835,7 +834,7 @@ Public Class Form1
             Next
 
             dt.Rows.Add(row)
-            System.Console.WriteLine("Irms=" & rIrms & "_Heat_temp=" & rW_th)
+            System.Console.WriteLine("Irms=" & rIrms & "_Heat_temp=" & rDelta_T)
 
         Next
 
@@ -857,7 +856,7 @@ Public Class Form1
         gsConditon(1, 0) = "current detection unit"
         gsConditon(1, giLegend_Num) = rCS_Name
         gsConditon(2, 0) = "Resistance(mΩ)"
-        gsConditon(2, giLegend_Num) = CType(r_A_Sr_Effectiv, String)
+        gsConditon(2, giLegend_Num) = CType(rR_part, String)
 
         gsConditon(3, 0) = "Size(mm)"
         Select Case SenderButton.Name
