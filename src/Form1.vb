@@ -915,7 +915,7 @@ Public Class Form1
 
         Dim row2 As DataRow = dtcondition.NewRow()
 
-        For i_col As Object = 1 To i_Num_condition
+        For i_col As Integer = 1 To i_Num_condition
             row2 = dtcondition.NewRow()
             For i As Integer = 0 To giLegend_Num
                 ' Empty cells are written as "-". The array is updated in place, so the dash
@@ -946,7 +946,7 @@ Public Class Form1
             Chart1.Series(dt.Columns(gsLegend(i)).ColumnName).ChartType = _
                               DataVisualization.Charting.SeriesChartType.Line
 
-            Chart1.Series(dt.Columns(gsLegend(i)).ColumnName).XValueMember = dt.Columns(0).ColumnName.ToString()
+            Chart1.Series(dt.Columns(gsLegend(i)).ColumnName).XValueMember = dt.Columns(0).ColumnName
 
             Chart1.Series(dt.Columns(gsLegend(i)).ColumnName).YValueMembers = dt.Columns(gsLegend(i)).ColumnName
 
@@ -1107,19 +1107,12 @@ Public Class Form1
     ''' clears it.
     ''' </summary>
     Private Sub TextBox_WindVerocityChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_WindVerocity.TextChanged
-        Dim sub_length As String
-
         If TextBox_SubLength.Text = "" Then
 
             MessageBox.Show("Board placement direction", "Error",
             MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Exit Sub
-
-
-        Else
-
-            sub_length = TextBox_SubLength.Text
 
         End If
 
@@ -1128,7 +1121,7 @@ Public Class Form1
             Exit Sub
         End If
 
-        TextBox_Qc.Text = 3.86 * ((CType(TextBox_WindVerocity.Text, Double) / CType(sub_length, Double)) ^ (0.5))
+        TextBox_Qc.Text = 3.86 * ((CType(TextBox_WindVerocity.Text, Double) / CType(TextBox_SubLength.Text, Double)) ^ (0.5))
     End Sub
 
     ''' <summary>
